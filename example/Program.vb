@@ -1,0 +1,27 @@
+' Registers a student and a book, lends the book to the student, keeps the records in FILE and prints them.
+Module Program
+    Function Main(args As String()) As Integer
+        If args.Length <> 3 Then
+            Console.Error.WriteLine("usage: dotnet run --project example -- FILE STUDENT BOOK")
+            Return 1
+        End If
+        Dim file = args(0), student = args(1), book = args(2)
+        Dim year = Date.Today.Year.ToString(), today = Date.Today.ToString("yyyy-MM-dd")
+        Dim ds As New DataSet29
+        If IO.File.Exists(file) Then ds.ReadXml(file)
+        ds.T_Alumnos.AddT_AlumnosRow(year, student, "RNE-0001", "General", "1ro", "A", "Biblioteca", today)
+        ds.T_Inventario.AddT_InventarioRow(year, book, "Autor", "Editorial", "1", "Lengua", "L-0001", "General", "1ro", "A", "Biblioteca", today)
+        ds.T_Prestamos.AddT_PrestamosRow(year, student, "RNE-0001", "General", "1ro", "A", "L-0001", book, "Autor", "Editorial", "Lengua", "Biblioteca", today)
+        ds.WriteXml(file, XmlWriteMode.WriteSchema)
+        For Each row As DataSet29.T_AlumnosRow In ds.T_Alumnos
+            Console.WriteLine($"T_Alumnos {row.No_Registro}: {row.Nombre_del_Alumno}")
+        Next
+        For Each row As DataSet29.T_InventarioRow In ds.T_Inventario
+            Console.WriteLine($"T_Inventario {row.No_Registro}: {row.Nombre_del_Libro}")
+        Next
+        For Each row As DataSet29.T_PrestamosRow In ds.T_Prestamos
+            Console.WriteLine($"T_Prestamos {row.No_Prestamo}: {row.Nombre_del_Libro} -> {row.Nombre_del_Alumno}")
+        Next
+        Return 0
+    End Function
+End Module
