@@ -1,5 +1,5 @@
 ' Registers a student and a book, lends the book to the student, keeps the records in FILE and prints them.
-Module Program
+Public Module Program
     Function Main(args As String()) As Integer
         If args.Length <> 3 Then
             Console.Error.WriteLine("usage: dotnet run --project example -- FILE STUDENT BOOK")

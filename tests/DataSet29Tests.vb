@@ -161,4 +161,20 @@ Public Class DataSet29Tests
         Assert.Throws(Of ConstraintException)(Sub() ds.T_Entregas.AddT_EntregasRow(again))
         Assert.Equal(1, ds.T_Entregas.Count)
     End Sub
+
+    <Fact>
+    Public Sub ExampleRunTwiceKeepsTwoStudentsBooksAndLoansInItsFile()
+        Dim file = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & ".xml")
+        Try
+            For run = 1 To 2
+                Assert.Equal(0, Example.Program.Main({file, "Maria Lopez", "Cien anos de soledad"}))
+            Next
+            Dim saved As New DataSet29
+            saved.ReadXml(file)
+            Assert.Equal({2, 2, 2}, {saved.T_Alumnos.Count, saved.T_Inventario.Count, saved.T_Prestamos.Count})
+            Assert.Equal("Cien anos de soledad", saved.T_Prestamos.FindByNo_Prestamo(1).Nombre_del_Libro)
+        Finally
+            IO.File.Delete(file)
+        End Try
+    End Sub
 End Class
