@@ -44,26 +44,16 @@ Public Class DataSet29Tests
     End Sub
 
     <Fact>
-    Public Sub BooksAreFoundByKeyWithEachValueInItsColumn()
+    Public Sub BooksLoansAndReturnsAreFoundByKeyWithEachValueInItsColumn()
         Dim ds As New DataSet29
         ds.T_Inventario.AddT_InventarioRow("2025", "Rayuela", "Cortazar", "Sudamericana", "3", "Lengua", "L-1", "General", "1ro", "A", "Marta", "2026-12-01")
         ds.T_Inventario.AddT_InventarioRow("Anio_Electivo", "Nombre_del_Libro", "Nombre_del_Autor", "Editorial", "Cantidad", "Materia", "Codigo_del_Libro", "Modalidad", "Curso", "Seccion", "Registrado_por", "Fecha_de_Registro")
         Assert.Equal("Rayuela", ds.T_Inventario.FindByNo_Registro(0).Nombre_del_Libro)
         AssertEachValueInItsColumn(ds.T_Inventario.FindByNo_Registro(1))
-    End Sub
-
-    <Fact>
-    Public Sub LoansAreFoundByKeyWithEachValueInItsColumn()
-        Dim ds As New DataSet29
         ds.T_Prestamos.AddT_PrestamosRow("2025", "Ana Diaz", "RNE-1", "General", "1ro", "A", "L-1", "Rayuela", "Cortazar", "Sudamericana", "Lengua", "Marta", "2026-12-01")
         ds.T_Prestamos.AddT_PrestamosRow("Anio_Electivo", "Nombre_del_Alumno", "RNE_del_Alumno", "Modalidad", "Curso", "Seccion", "Codigo_del_Libro", "Nombre_del_Libro", "Nombre_del_Autor", "Editorial", "Materia", "Entregado_por", "Fecha_de_Prestamo")
         Assert.Equal("Ana Diaz", ds.T_Prestamos.FindByNo_Prestamo(0).Nombre_del_Alumno)
         AssertEachValueInItsColumn(ds.T_Prestamos.FindByNo_Prestamo(1))
-    End Sub
-
-    <Fact>
-    Public Sub ReturnsAreFoundByKeyWithEachValueInItsColumn()
-        Dim ds As New DataSet29
         ds.T_Entregas.AddT_EntregasRow("2025", "Ana Diaz", "General", "1ro", "A", "RNE-1", "L-1", "Rayuela", "Cortazar", "Sudamericana", "Lengua", "Marta", "2026-12-09")
         ds.T_Entregas.AddT_EntregasRow("Anio_Electivo", "Nombre_del_Alumno", "Modalidad", "Curso", "Seccion", "RNE_del_Alumno", "Codigo_del_Libro", "Nombre_del_Libro", "Nombre_del_Autor", "Editorial", "Materia", "Recibido_por", "Fecha_de_Entrega")
         Assert.Equal("Ana Diaz", ds.T_Entregas.FindByNo_Entrega(0).Nombre_del_Alumno)
