@@ -6,12 +6,13 @@ Public Module Program
             Return 1
         End If
         Dim file = args(0), student = args(1), book = args(2)
-        Dim year = Date.Today.Year.ToString(), today = Date.Today.ToString("yyyy-MM-dd")
+        Dim year = Date.Today.Year.ToString(), today = Date.Today.ToString("yyyy-MM-dd", Globalization.CultureInfo.InvariantCulture)
         Dim ds As New DataSet29
         If IO.File.Exists(file) Then ds.ReadXml(file)
-        ds.T_Alumnos.AddT_AlumnosRow(year, student, "RNE-0001", "General", "1ro", "A", "Biblioteca", today)
-        ds.T_Inventario.AddT_InventarioRow(year, book, "Autor", "Editorial", "1", "Lengua", "L-0001", "General", "1ro", "A", "Biblioteca", today)
-        ds.T_Prestamos.AddT_PrestamosRow(year, student, "RNE-0001", "General", "1ro", "A", "L-0001", book, "Autor", "Editorial", "Lengua", "Biblioteca", today)
+        Dim rne = $"RNE-{ds.T_Alumnos.Count + 1:0000}", code = $"L-{ds.T_Inventario.Count + 1:0000}"
+        ds.T_Alumnos.AddT_AlumnosRow(year, student, rne, "General", "1ro", "A", "Biblioteca", today)
+        ds.T_Inventario.AddT_InventarioRow(year, book, "Autor", "Editorial", "1", "Lengua", code, "General", "1ro", "A", "Biblioteca", today)
+        ds.T_Prestamos.AddT_PrestamosRow(year, student, rne, "General", "1ro", "A", code, book, "Autor", "Editorial", "Lengua", "Biblioteca", today)
         ds.WriteXml(file, XmlWriteMode.WriteSchema)
         For Each row As DataSet29.T_AlumnosRow In ds.T_Alumnos
             Console.WriteLine($"T_Alumnos {row.No_Registro}: {row.Nombre_del_Alumno}")

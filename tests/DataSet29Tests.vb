@@ -152,18 +152,27 @@ Public Class DataSet29Tests
         Assert.Equal(1, ds.T_Entregas.Count)
     End Sub
 
+    ' Run under a culture whose calendar is not the Gregorian one: the loan's date must still be in the year it records.
     <Fact>
     Public Sub ExampleRunTwiceKeepsTwoStudentsBooksAndLoansInItsFile()
         Dim file = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & ".xml")
+        Dim culture = Globalization.CultureInfo.CurrentCulture
         Try
-            For run = 1 To 2
-                Assert.Equal(0, Example.Program.Main({file, "Maria Lopez", "Cien anos de soledad"}))
-            Next
+            Globalization.CultureInfo.CurrentCulture = New Globalization.CultureInfo("th-TH")
+            Assert.Equal(0, Example.Program.Main({file, "Maria Lopez", "Cien anos de soledad"}))
+            Assert.Equal(0, Example.Program.Main({file, "Juan Perez", "Rayuela"}))
             Dim saved As New DataSet29
             saved.ReadXml(file)
             Assert.Equal({2, 2, 2}, {saved.T_Alumnos.Count, saved.T_Inventario.Count, saved.T_Prestamos.Count})
-            Assert.Equal("Cien anos de soledad", saved.T_Prestamos.FindByNo_Prestamo(1).Nombre_del_Libro)
+            Dim loan = saved.T_Prestamos.FindByNo_Prestamo(1)
+            Assert.Equal("Rayuela", loan.Nombre_del_Libro)
+            Assert.StartsWith(loan.Anio_Electivo & "-", loan.Fecha_de_Prestamo)
+            Assert.Equal(saved.T_Inventario.FindByNo_Registro(1).Codigo_del_Libro, loan.Codigo_del_Libro)
+            Assert.NotEqual(saved.T_Inventario.FindByNo_Registro(0).Codigo_del_Libro, loan.Codigo_del_Libro)
+            Assert.Equal(saved.T_Alumnos.FindByNo_Registro(1).RNE_del_Alumno, loan.RNE_del_Alumno)
+            Assert.NotEqual(saved.T_Alumnos.FindByNo_Registro(0).RNE_del_Alumno, loan.RNE_del_Alumno)
         Finally
+            Globalization.CultureInfo.CurrentCulture = culture
             IO.File.Delete(file)
         End Try
     End Sub
