@@ -6,7 +6,7 @@ Public Module Program
             Return 1
         End If
         Dim file = args(0), student = args(1), book = args(2)
-        Dim year = Date.Today.Year.ToString(), today = Date.Today.ToString("yyyy-MM-dd", Globalization.CultureInfo.InvariantCulture)
+        Dim today = Date.Today.ToString("yyyy-MM-dd", Globalization.CultureInfo.InvariantCulture), year = today.Substring(0, 4)
         Dim ds As New DataSet29
         If IO.File.Exists(file) Then ds.ReadXml(file)
         Dim rne = $"RNE-{ds.T_Alumnos.Count + 1:0000}", code = $"L-{ds.T_Inventario.Count + 1:0000}"
